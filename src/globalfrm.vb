@@ -9,6 +9,11 @@ Public Class globalfrm
         btnOpen.Select()
 
     End Sub
+
+    Private Sub Globalfrm_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
+        'start the blinking of the call instructions once, when the window first opens
+        Flash()
+    End Sub
     'function used when opening a file. 
     Public Sub openXml(ByVal xmlDoc As XmlDocument)
         'save the XML Node List a call we called consider to iterate through the elements
@@ -72,6 +77,11 @@ Public Class globalfrm
             ' The assigned call window is locked in the same way as the number.
             If x.SelectSingleNode("Time_To_Make_Call") IsNot Nothing Then
                 txtTimeToMake.Text = x.SelectSingleNode("Time_To_Make_Call").InnerText.ToString
+                txtTimeToMake.Enabled = False
+            End If
+            ' An assigned window given in hours is shown as text such as "3 to 5 PM".
+            If x.SelectSingleNode("timeToCall_From") IsNot Nothing And x.SelectSingleNode("timeToCall_To") IsNot Nothing Then
+                txtTimeToMake.Text = timeToMake(consider)
                 txtTimeToMake.Enabled = False
             End If
 
@@ -375,6 +385,11 @@ Public Class globalfrm
         RemoveText()
     End Sub
 
+    Private Sub TxtLivePerson_Leave(sender As Object, e As EventArgs) Handles txtLivePerson.Leave
+        'call the addText function
+        AddText()
+    End Sub
+
     ''' <summary>
     ''' Rebuilding the controls resets every field to its designer value. Globalfrm_Load is not
     ''' called, so the pickers keep designer defaults.
@@ -393,6 +408,15 @@ Public Class globalfrm
     Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem.Click
         'Close the app
         Me.Close()
+    End Sub
+
+    Private Sub ViewHelpToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ViewHelpToolStripMenuItem.Click
+        'show the steps of a test
+        MessageBox.Show("1. Load the assigned test with Load Test." & vbCrLf &
+                        "2. Make the call to the number to call, in the time to make call." & vbCrLf &
+                        "3. Answer every question YES or NO." & vbCrLf &
+                        "4. Save the results with Save File." & vbCrLf &
+                        "5. Generate the report with Generate PDF Report.", "Help")
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
