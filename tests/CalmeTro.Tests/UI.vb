@@ -83,7 +83,7 @@ Module UI
     End Function
 
     'the thirteen answers that the tests give, question 14's last
-    ReadOnly Answers As String() = {"YES", "NO", "YES", "NO", "YES", "NO", "YES", "NO", "YES", "NO", "YES", "YES", "NO"}
+    Friend ReadOnly Answers As String() = {"YES", "NO", "YES", "NO", "YES", "NO", "YES", "NO", "YES", "NO", "YES", "YES", "NO"}
 
     Function AnswerBoxes(form As globalfrm) As ComboBox()
         Return {form.CBanswer1, form.CBanswer2, form.CBanswer3, form.CBanswer4, form.CBanswer5, form.CBanswer6, form.CBanswer7,
