@@ -57,7 +57,7 @@ Module UI
                 For Each dialog In Application.OpenForms.Cast(Of Form)().ToArray()
                     If dialog.GetType().Assembly IsNot GetType(Form).Assembly OrElse Not dialog.Visible Then Continue For
                     Dim text = dialog.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                    said.Add(If(text Is Nothing, dialog.Text, CStr(text?.GetValue(dialog))))
+                    said.Add(If(text Is Nothing, dialog.Text, CStr(text.GetValue(dialog))))
                     If said.Count > replies.Length Then
                         dialog.Close()
                         Continue For
