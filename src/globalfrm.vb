@@ -65,12 +65,12 @@ Public Class globalfrm
                 txtComments.Text = x.SelectSingleNode("What_Happened_During_Call").InnerText.ToString
             End If
 
-            If Not x.SelectSingleNode("Test_Date").InnerText.ToString Is "" Then
+            If Not x.SelectSingleNode("Test_Date") Is Nothing AndAlso Not x.SelectSingleNode("Test_Date").InnerText.ToString Is "" Then
                 ' The text becomes a DateTime through Visual Basic's implicit conversion, so it
                 ' must parse under the current culture.
                 DateTimePicker1.Value = x.SelectSingleNode("Test_Date").InnerText.ToString
             End If
-            If Not x.SelectSingleNode("Local_Time").InnerText.ToString Is "" Then
+            If Not x.SelectSingleNode("Local_Time") Is Nothing AndAlso Not x.SelectSingleNode("Local_Time").InnerText.ToString Is "" Then
                 DateTimePicker2.Value = x.SelectSingleNode("Local_Time").InnerText.ToString
             End If
 
@@ -87,7 +87,7 @@ Public Class globalfrm
 
             Dim k = 1
             For Each y In AnswersList
-                If x.SelectSingleNode("Cbanswer" & k.ToString).InnerText.ToString IsNot Nothing Then
+                If x.SelectSingleNode("Cbanswer" & k.ToString) IsNot Nothing Then
                     y.SelectedItem = x.SelectSingleNode("Cbanswer" & k.ToString).InnerText.ToString
                 Else
                     y.SelectedItem = ""

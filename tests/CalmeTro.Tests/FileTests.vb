@@ -25,6 +25,15 @@ Public Class FileTests
 
                        File.WriteAllText(path, "not a test")
                        Assert.Equal({"Please select a XML file", "Could not open file"}, UI.Answering(AddressOf form.OpenToolStripMenuItem.PerformClick, path, "OK"))
+
+                       'a file without the dates, or without the answers, loads all that it gives
+                       For Each missing In {"Test_Date", "Local_Time", "Cbanswer"}
+                           test = XDocument.Load(UI.TestFile())
+                           test.Root.Elements().Where(Function(node) node.Name.LocalName.StartsWith(missing)).Remove()
+                           test.Save(path)
+                           Assert.Equal({"Please select a XML file"}, UI.Answering(AddressOf form.btnOpen.PerformClick, path))
+                           Assert.Equal(If(missing = "Cbanswer", New String(12) {}, UI.Answers), UI.AnswerBoxes(form).Select(Function(box) CStr(box.SelectedItem)))
+                       Next
                    End Using
                End Sub)
     End Sub
