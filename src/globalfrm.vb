@@ -71,7 +71,8 @@ Public Class globalfrm
                 DateTimePicker1.Value = x.SelectSingleNode("Test_Date").InnerText.ToString
             End If
             If Not x.SelectSingleNode("Local_Time") Is Nothing AndAlso Not x.SelectSingleNode("Local_Time").InnerText.ToString Is "" Then
-                DateTimePicker2.Value = x.SelectSingleNode("Local_Time").InnerText.ToString
+                ' saveFile writes this month first, whatever the culture, so it is read the same way.
+                DateTimePicker2.Value = Date.Parse(x.SelectSingleNode("Local_Time").InnerText.ToString, Globalization.CultureInfo.InvariantCulture)
             End If
 
             ' The assigned call window is locked in the same way as the number.
@@ -238,9 +239,14 @@ Public Class globalfrm
                 xmlDoc.XmlResolver = Nothing
                 'Read the xml document
                 fs = New System.IO.FileStream(OpenFileDialog1.FileName, IO.FileMode.Open, IO.FileAccess.Read)
-                xmlDoc.Load(fs)
-                fs.Close()
+                Using fs
+                    xmlDoc.Load(fs)
+                    fs.Close()
+                End Using
                 'call the read method
+                For Each removed As Control In Me.Controls.Cast(Of Control).ToArray()
+                    removed.Dispose()
+                Next
                 Me.Controls.Clear()
                 InitializeComponent()
                 ' The form is rebuilt first and the pickers are reset to now. openXml runs last,
@@ -261,7 +267,7 @@ Public Class globalfrm
             txtLivePerson.Visible = True
         Else
 
-            txtLivePerson.Visible = True
+            txtLivePerson.Visible = False
         End If
     End Sub
     Sub saveFile()
@@ -310,7 +316,7 @@ Public Class globalfrm
                         .WriteStartElement("Local_Time")
                         ' The date comes from the first picker and the time of day from the
                         ' second. TimeOfDay.ToString includes seconds and any fraction.
-                        .WriteString(Format(DateTimePicker1.Value.Date, "MM/dd/yyyy").ToString & " " & DateTimePicker2.Value.TimeOfDay.ToString)
+                        .WriteString(DateTimePicker1.Value.Date.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & " " & DateTimePicker2.Value.TimeOfDay.ToString)
                         .WriteEndElement()
                         .WriteStartElement("Number_To_Call")
                         .WriteString(txtTelephoneNumber.Text.ToString)
@@ -396,6 +402,9 @@ Public Class globalfrm
     ''' </summary>
     Private Sub NewToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles NewToolStripMenuItem.Click
         'Call the clear method
+        For Each removed As Control In Me.Controls.Cast(Of Control).ToArray()
+            removed.Dispose()
+        Next
         Me.Controls.Clear()
         InitializeComponent()
     End Sub
