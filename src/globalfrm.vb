@@ -243,10 +243,10 @@ Public Class globalfrm
                     xmlDoc.Load(fs)
                     fs.Close()
                 End Using
-                'call the read method
                 For Each removed As Control In Me.Controls.Cast(Of Control).ToArray()
                     removed.Dispose()
                 Next
+                'call the read method
                 Me.Controls.Clear()
                 InitializeComponent()
                 ' The form is rebuilt first and the pickers are reset to now. openXml runs last,

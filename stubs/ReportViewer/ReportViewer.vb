@@ -49,10 +49,6 @@ Namespace Microsoft.Reporting.WinForms
             For Each dataSet As XmlElement In definition.SelectNodes("/r:Report/r:DataSets/r:DataSet", ns)
                 Dim name = dataSet.GetAttribute("Name")
                 Dim data = DataSources.FirstOrDefault(Function(d) d.Name = name)
-                If data Is Nothing Then
-                    text.AppendLine("A data source instance has not been supplied for the data source '" & name & "'.")
-                    Continue For
-                End If
                 For Each row As DataRow In CType(data.Value, DataTable).Rows
                     For Each field As XmlElement In dataSet.SelectNodes("r:Fields/r:Field", ns)
                         text.AppendLine(field.GetAttribute("Name") & ": " & row(field.SelectSingleNode("r:DataField", ns).InnerText).ToString())
