@@ -154,27 +154,27 @@ Public Class globalfrm
         End With
     End Function
 
-    Private Function validatation() As Boolean
+    Private Function validation() As Boolean
         'create a function that will be called to validate input before we save.
-        Dim x As Boolean
+        Dim allAnswered As Boolean
         ' SelectedIndex is -1 until an answer is picked, so every box must hold YES or NO.
         If (CBanswer1.SelectedIndex > -1 And CBanswer2.SelectedIndex > -1 And CBanswer3.SelectedIndex > -1 And CBanswer4.SelectedIndex > -1 And CBanswer5.SelectedIndex > -1 And
             CBanswer6.SelectedIndex > -1 And CBanswer7.SelectedIndex > -1 And CBanswer8.SelectedIndex > -1 And CBanswer9.SelectedIndex > -1 And CBanswer10.SelectedIndex > -1 And
             CBanswer11.SelectedIndex > -1 And CBanswer12.SelectedIndex > -1 And CBanswer14.SelectedIndex > -1) _
             Then
             'check if everything is filled in
-            x = True
+            allAnswered = True
         End If
-        Dim y As Boolean
+        Dim lineComplete As Boolean
         ' 14 is the full length of "(999) 000-0000" with every position filled. A typed carrier
         ' counts if it differs from the prompt text.
         If (rbtLandLine.Checked = True Or rbtMobileLine.Checked = True) And txtFromLine.Text.Length = 14 And (cmbCarrier.SelectedIndex > -1 _
             Or cmbCarrier.Text <> "Select or type carrier") Then
-            y = True
+            lineComplete = True
         End If
 
         ' When either check fails, the function returns the default False.
-        If x = True And y = True Then
+        If allAnswered = True And lineComplete = True Then
             Return True
         Else
         End If
@@ -273,7 +273,7 @@ Public Class globalfrm
     Sub saveFile()
         Try
             'first change answers to yes/no
-            If validatation() Then
+            If validation() Then
                 'check if landline/mobile radio button is selected
                 Dim lineFromType As String
                 ' These strings are read back by openXml, which tests only for "Testing Landline".
@@ -337,7 +337,7 @@ Public Class globalfrm
                         Dim j = 1
                         For Each i In AnswersList
                             .WriteStartElement("Cbanswer" & j.ToString)
-                            ' SelectedItem is not Nothing here, because validatation passed only
+                            ' SelectedItem is not Nothing here, because validation passed only
                             ' when every box had a selection.
                             .WriteString(i.SelectedItem.ToString)
                             .WriteEndElement()
@@ -433,7 +433,7 @@ Public Class globalfrm
         Try
             Dim lineFromType As String
             'Make sure all fields are filled before generating a report.
-            If validatation() = True Then
+            If validation() = True Then
                 'remove livePerson placeholder text (if it is present)
                 If txtLivePerson.Text = "If so, what did they say?" Then
                     txtLivePerson.Text = ""
