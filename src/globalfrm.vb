@@ -16,14 +16,14 @@ Public Class globalfrm
     End Sub
     'function used when opening a file. 
     Public Sub openXml(ByVal xmlDoc As XmlDocument)
-        'save the XML Node List a call we called consider to iterate through the elements
-        Dim consider As XmlNodeList = xmlDoc.SelectNodes("Test")
+        'save the Test nodes in an XML Node List to iterate through the elements
+        Dim testNodes As XmlNodeList = xmlDoc.SelectNodes("Test")
         Dim x As XmlNode
         'save each cb into an array so we can itereate through them.
         Dim AnswersList() As ComboBox = {CBanswer1, CBanswer2, CBanswer3, CBanswer4, CBanswer5, CBanswer6, CBanswer7, CBanswer8,
                                         CBanswer9, CBanswer10, CBanswer11, CBanswer12, CBanswer14}
         'cycle through
-        For Each x In consider
+        For Each x In testNodes
 
             ' An assigned number is locked so the tester cannot change which number the test
             ' targets.
@@ -82,7 +82,7 @@ Public Class globalfrm
             End If
             ' An assigned window given in hours is shown as text such as "3 to 5 PM".
             If x.SelectSingleNode("timeToCall_From") IsNot Nothing And x.SelectSingleNode("timeToCall_To") IsNot Nothing Then
-                txtTimeToMake.Text = timeToMake(consider)
+                txtTimeToMake.Text = timeToMake(testNodes)
                 txtTimeToMake.Enabled = False
             End If
 
