@@ -28,26 +28,25 @@ Public Class globalfrm
             ' An assigned number is locked so the tester cannot change which number the test
             ' targets.
             If Not x.SelectSingleNode("Number_To_Call") Is Nothing Then
-                txtTelephoneNumber.Text = x.SelectSingleNode("Number_To_Call").InnerText.ToString
+                txtTelephoneNumber.Text = x.SelectSingleNode("Number_To_Call").InnerText
                 txtTelephoneNumber.Enabled = False
             End If
             If Not x.SelectSingleNode("testCountry") Is Nothing Then
-                lblCountry.Text = x.SelectSingleNode("testCountry").InnerText.ToString
+                lblCountry.Text = x.SelectSingleNode("testCountry").InnerText
             End If
             If Not x.SelectSingleNode("testDate") Is Nothing Then
-                lblDate.Text = x.SelectSingleNode("testDate").InnerText.ToString
+                lblDate.Text = x.SelectSingleNode("testDate").InnerText
             End If
             If Not x.SelectSingleNode("testType") Is Nothing Then
-                lblType.Text = x.SelectSingleNode("testType").InnerText.ToString
+                lblType.Text = x.SelectSingleNode("testType").InnerText
             End If
             If Not x.SelectSingleNode("Did_Live_Person_Answered") Is Nothing Then
-                txtLivePerson.Text = x.SelectSingleNode("Did_Live_Person_Answered").InnerText.ToString
+                txtLivePerson.Text = x.SelectSingleNode("Did_Live_Person_Answered").InnerText
             End If
             If Not x.SelectSingleNode("From_Mobile_Or_land") Is Nothing Then
-                Dim y As String = x.SelectSingleNode("From_Mobile_Or_land").InnerText.ToString
                 ' This must match the exact string saveFile writes. Any other value, including a
                 ' blank, selects the mobile line.
-                If x.SelectSingleNode("From_Mobile_Or_land").InnerText.ToString = "Testing Landline" Then
+                If x.SelectSingleNode("From_Mobile_Or_land").InnerText = "Testing Landline" Then
                     rbtLandLine.Checked = True
                 Else
                     rbtMobileLine.Checked = True
@@ -56,28 +55,28 @@ Public Class globalfrm
 
             End If
             If Not x.SelectSingleNode("From_Line") Is Nothing Then
-                txtFromLine.Text = x.SelectSingleNode("From_Line").InnerText.ToString
+                txtFromLine.Text = x.SelectSingleNode("From_Line").InnerText
             End If
             If Not x.SelectSingleNode("Line_Carrier") Is Nothing Then
-                cmbCarrier.Text = x.SelectSingleNode("Line_Carrier").InnerText.ToString
+                cmbCarrier.Text = x.SelectSingleNode("Line_Carrier").InnerText
             End If
             If Not x.SelectSingleNode("What_Happened_During_Call") Is Nothing Then
-                txtComments.Text = x.SelectSingleNode("What_Happened_During_Call").InnerText.ToString
+                txtComments.Text = x.SelectSingleNode("What_Happened_During_Call").InnerText
             End If
 
-            If Not x.SelectSingleNode("Test_Date") Is Nothing AndAlso Not x.SelectSingleNode("Test_Date").InnerText.ToString Is "" Then
+            If Not x.SelectSingleNode("Test_Date") Is Nothing AndAlso Not x.SelectSingleNode("Test_Date").InnerText Is "" Then
                 ' The text becomes a DateTime through Visual Basic's implicit conversion, so it
                 ' must parse under the current culture.
-                DateTimePicker1.Value = x.SelectSingleNode("Test_Date").InnerText.ToString
+                DateTimePicker1.Value = x.SelectSingleNode("Test_Date").InnerText
             End If
-            If Not x.SelectSingleNode("Local_Time") Is Nothing AndAlso Not x.SelectSingleNode("Local_Time").InnerText.ToString Is "" Then
+            If Not x.SelectSingleNode("Local_Time") Is Nothing AndAlso Not x.SelectSingleNode("Local_Time").InnerText Is "" Then
                 ' saveFile writes this month first, whatever the culture, so it is read the same way.
-                DateTimePicker2.Value = Date.Parse(x.SelectSingleNode("Local_Time").InnerText.ToString, Globalization.CultureInfo.InvariantCulture)
+                DateTimePicker2.Value = Date.Parse(x.SelectSingleNode("Local_Time").InnerText, Globalization.CultureInfo.InvariantCulture)
             End If
 
             ' The assigned call window is locked in the same way as the number.
             If x.SelectSingleNode("Time_To_Make_Call") IsNot Nothing Then
-                txtTimeToMake.Text = x.SelectSingleNode("Time_To_Make_Call").InnerText.ToString
+                txtTimeToMake.Text = x.SelectSingleNode("Time_To_Make_Call").InnerText
                 txtTimeToMake.Enabled = False
             End If
             ' An assigned window given in hours is shown as text such as "3 to 5 PM".
@@ -89,7 +88,7 @@ Public Class globalfrm
             Dim k = 1
             For Each y In AnswersList
                 If x.SelectSingleNode("Cbanswer" & k.ToString) IsNot Nothing Then
-                    y.SelectedItem = x.SelectSingleNode("Cbanswer" & k.ToString).InnerText.ToString
+                    y.SelectedItem = x.SelectSingleNode("Cbanswer" & k.ToString).InnerText
                 Else
                     y.SelectedItem = ""
                 End If
@@ -117,14 +116,13 @@ Public Class globalfrm
             If x.SelectSingleNode("timeToCall_From") IsNot Nothing And x.SelectSingleNode("timeToCall_To") IsNot Nothing Then
                 ' Node text is converted to Integer implicitly. If several nodes match, the last
                 ' pair wins. If none match, the result is "0 to 0 PM".
-                timeFrom = x.SelectSingleNode("timeToCall_From").InnerText.ToString
-                timeTo = x.SelectSingleNode("timeToCall_To").InnerText.ToString
+                timeFrom = x.SelectSingleNode("timeToCall_From").InnerText
+                timeTo = x.SelectSingleNode("timeToCall_To").InnerText
             End If
 
         Next
         ' For example, 3 and 5 give "3 to 5 PM". The suffix is always PM.
-        Dim time As String = (timeFrom.ToString + " to " + timeTo.ToString + " PM").ToString()
-        Return time
+        Return timeFrom.ToString + " to " + timeTo.ToString + " PM"
     End Function
 
     Private Sub Label19_Click(sender As Object, e As EventArgs) Handles Label19.Click
@@ -147,7 +145,7 @@ Public Class globalfrm
             'open Test Node
             .WriteStartElement("Test")
             .WriteStartElement("From_Line")
-            .WriteString(txtFromLine.Text.ToString)
+            .WriteString(txtFromLine.Text)
             'close Test Node
             .WriteEndElement()
 
@@ -296,15 +294,15 @@ Public Class globalfrm
                         'open Test Node
                         .WriteStartElement("Test")
                         .WriteStartElement("From_Mobile_Or_land")
-                        .WriteString(lineFromType.ToString)
+                        .WriteString(lineFromType)
                         'close Line node
                         .WriteEndElement()
                         .WriteStartElement("From_Line")
-                        .WriteString(txtFromLine.Text.ToString)
+                        .WriteString(txtFromLine.Text)
                         'close Line node
                         .WriteEndElement()
                         .WriteStartElement("Line_Carrier")
-                        .WriteString(cmbCarrier.Text.ToString)
+                        .WriteString(cmbCarrier.Text)
                         'close Carrier node
                         .WriteEndElement()
                         .WriteStartElement("Test_Date")
@@ -319,19 +317,19 @@ Public Class globalfrm
                         .WriteString(DateTimePicker1.Value.Date.ToString("MM/dd/yyyy", Globalization.CultureInfo.InvariantCulture) & " " & DateTimePicker2.Value.TimeOfDay.ToString)
                         .WriteEndElement()
                         .WriteStartElement("Number_To_Call")
-                        .WriteString(txtTelephoneNumber.Text.ToString)
+                        .WriteString(txtTelephoneNumber.Text)
                         'close Line node
                         .WriteEndElement()
                         .WriteStartElement("Time_To_Make_Call")
-                        .WriteString(txtTimeToMake.Text.ToString)
+                        .WriteString(txtTimeToMake.Text)
                         'close Line node
                         .WriteEndElement()
                         .WriteStartElement("What_Happened_During_Call")
-                        .WriteString(txtComments.Text.ToString)
+                        .WriteString(txtComments.Text)
                         'close Line node
                         .WriteEndElement()
                         .WriteStartElement("Did_Live_Person_Answered")
-                        .WriteString(txtLivePerson.Text.ToString)
+                        .WriteString(txtLivePerson.Text)
                         'close Line node
                         .WriteEndElement()
                         Dim j = 1
@@ -440,7 +438,7 @@ Public Class globalfrm
                 End If
                 'Set the test type
                 If rbtLandLine.Checked = True Then
-                    lineFromType = ("Landline")
+                    lineFromType = "Landline"
                 End If
                 If rbtMobileLine.Checked = True Then
                     lineFromType = "Mobile"
@@ -454,7 +452,7 @@ Public Class globalfrm
                 ' Values are matched to DataTable1 columns by position, so this order must follow
                 ' that table's column order.
                 outgoingDataTable.Rows.Add(cmbCarrier.Text, DateTimePicker1.Value.ToString("MM/dd/yyyy"), txtTelephoneNumber.Text,
-                                           DateTimePicker2.Value.ToString("hh':'mm tt"), lineFromType.ToString, txtTimeToMake.Text, txtComments.Text,
+                                           DateTimePicker2.Value.ToString("hh':'mm tt"), lineFromType, txtTimeToMake.Text, txtComments.Text,
                                            lblCountry.Text, txtFromLine.Text)
 
 
